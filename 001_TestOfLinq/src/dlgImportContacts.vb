@@ -26,7 +26,7 @@ Public Class dlgImportContacts
         ' If these threads are different, it returns true.
         If Me.ugCompanies.InvokeRequired Then
             Dim d As New SetCompaniesText(AddressOf ChgCompaniesText)
-            Me.Invoke(d, New Object() {text})
+            Me.ugCompanies.Invoke(d, New Object() {text})
         Else
             Me.ugCompanies.Text = "Companies (Records Returned = " & text & " )"
         End If
@@ -49,7 +49,7 @@ Public Class dlgImportContacts
         ' If these threads are different, it returns true.
         If Me.ugContacts.InvokeRequired Then
             Dim d As New SetContactsText(AddressOf ChgContactsText)
-            Me.Invoke(d, New Object() {text})
+            Me.ugContacts.Invoke(d, New Object() {text})
         Else
             Me.ugContacts.Text = "Contacts (Records Returned = " & text(0) & " )" _
                    & System.Environment.NewLine _
