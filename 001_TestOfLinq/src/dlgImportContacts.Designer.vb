@@ -773,7 +773,7 @@ Partial Class dlgImportContacts
     Friend WithEvents button_Reload_Companies As Infragistics.Win.Misc.UltraButton
     Friend WithEvents ulSelFolder As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents CompanyInfoBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents CompanyInfo As TestOfLinq.CompanyInfo
+    Public WithEvents CompanyInfo As TestOfLinq.CompanyInfo
     Friend WithEvents button_Show_Company_Filterrow As Infragistics.Win.Misc.UltraButton
     Friend WithEvents button_Show_Contacts_Filterrow As Infragistics.Win.Misc.UltraButton
     Friend WithEvents button_Check_Uncheck_Boxes As Infragistics.Win.Misc.UltraButton

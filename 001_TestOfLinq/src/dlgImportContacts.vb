@@ -35,9 +35,9 @@ Public Class dlgImportContacts
 
     Friend Delegate Sub SetContactsText(ByVal text() As String)
     ''' <summary>
-    ''' Starts at 10, the same returned count that control_UI_Loading shows.
+    ''' The number of top-level contacts ticked; ChgContactsText sets it to the returned count.
     ''' </summary>
-    Private m_ContactsSelected As Integer = 10
+    Private m_ContactsSelected As Integer = 0
     Private m_ContactsLoaded As Integer = 0
 
     '************************************************************
@@ -261,13 +261,17 @@ Public Class dlgImportContacts
         ' Clearing first leaves FullName as the only sort column, ascending and not grouped.
         band.SortedColumns.Clear()
         band.SortedColumns.Add("FullName", False, False)
+        ShowContactsCount()
+
+
+    End Sub
+
+    Private Sub ShowContactsCount()
         ' count(1) holds two elements, 0 and 1, and ChgContactsText reads both.
         Dim count(1) As String
-        count(0) = Format(10, "###,##0")
-        count(1) = Format(0, "###,##0")
+        count(0) = Format(Me.ugContacts.Rows.Count, "###,##0")
+        count(1) = Format(m_ContactsLoaded, "###,##0")
         ChgContactsText(count)
-
-
     End Sub
 
 #End Region
@@ -289,6 +293,7 @@ Public Class dlgImportContacts
 
         ' Each call binds a new table, so earlier rows and the company selection are dropped.
         Dim loadedContactsData As New CompanyInfo.CompanyDataDataTable
+        loadedContactsData.Merge(Me.CompanyInfo.CompanyData)
 
         Me.ugCompanies.DataSource = loadedContactsData
 
@@ -300,7 +305,20 @@ Public Class dlgImportContacts
     End Sub
 
     Private Sub getSelectedContacts()
+        Dim row As UltraGridRow
+        Dim companyID As Object
 
+        ' Each ticked contact not yet imported is assigned to the selected company; the
+        ' WasSelected filter then hides it.
+        companyID = Me.ugCompanies.Selected.Rows(0).Cells("BelmelorID").Value
+        For Each row In Me.ugContacts.Rows
+            If CBool(row.Cells("Contacts").Value) AndAlso Not CBool(row.Cells("WasSelected").Value) Then
+                row.Cells("WorkKey").Value = companyID
+                row.Cells("WasSelected").Value = True
+                m_ContactsLoaded += 1
+            End If
+        Next row
+        ShowContactsCount()
     End Sub
 
 #End Region
@@ -308,7 +326,19 @@ Public Class dlgImportContacts
 #Region " Contact Grid Events "
 
     Private Sub ugCompanies_AfterSelectChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterSelectChangeEventArgs) Handles ugCompanies.AfterSelectChange
+        Dim row As UltraGridRow
 
+        m_CompaniesSelected = Me.ugCompanies.Selected.Rows.Count
+        If m_CompaniesSelected = 0 Then
+            Me.txtSelectedCompany.Text = ""
+        Else
+            row = Me.ugCompanies.Selected.Rows(0)
+            Me.txtSelectedCompany.Text = row.Cells("Name").Value & vbNewLine _
+                & row.Cells("Addr1").Value & vbNewLine _
+                & row.Cells("City").Value & ", " & row.Cells("state").Value & " " & row.Cells("postalcode").Value & vbNewLine _
+                & row.Cells("country").Value
+        End If
+        Import_Contacts_Enabled_Status()
     End Sub
 
     Private Sub ugContacts_AfterHeaderCheckStateChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterHeaderCheckStateChangedEventArgs) Handles ugContacts.AfterHeaderCheckStateChanged
@@ -332,8 +362,15 @@ Public Class dlgImportContacts
     End Sub
 
     Private Sub ugContacts_CellChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles ugContacts.CellChange
+        Dim row As UltraGridRow
 
-
+        If e.Cell.Column.Key = "Contacts" Then
+            m_ContactsSelected = 0
+            For Each row In Me.ugContacts.Rows
+                If CBool(row.Cells("Contacts").Value) Then m_ContactsSelected += 1
+            Next row
+            Import_Contacts_Enabled_Status()
+        End If
     End Sub
 
     Private Sub ugContacts_BeforeRowExpanded(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CancelableRowEventArgs) Handles ugContacts.BeforeRowExpanded

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Infragistics.Win
 Imports Infragistics.Win.UltraWinDataSource
 Imports Infragistics.Win.UltraWinGrid
@@ -26,6 +27,18 @@ Public Class ImportContactsTests
         Return contact
     End Function
 
+    Private Sub AddCompany(ByVal id As String, ByVal name As String, ByVal isDefault As Boolean)
+        dlg.CompanyInfo.CompanyData.AddCompanyDataRow(id, name, isDefault, "Customer", "Retail", "1 Main St", "Springfield", "IL", "62701", "USA", "Sangamon")
+    End Sub
+
+    ''' <summary>Presses the mouse on the shown row at that line, x pixels from the left, as a click does.</summary>
+    Private Shared Sub Click(ByVal grid As UltraGrid, ByVal line As Integer, ByVal x As Integer)
+        ' The stand-in paints the caption's lines, then the header line, then a line a row.
+        Dim lineHeight = grid.Font.Height + 6
+        Dim y = grid.Text.Split(ControlChars.Lf).Length * grid.Font.Height + 6 + (line + 1) * lineHeight + lineHeight \ 2
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+    End Sub
+
     ''' <summary>Shows the dialog and waits for the two loads that Load starts in the background.</summary>
     Private Sub Open()
         dlg.Show()
@@ -50,11 +63,14 @@ Public Class ImportContactsTests
         AddContact("Zed")
         AddContact("Amy")
         AddContact("Mia")
+        AddCompany("B-1", "Acme", False)
+        AddCompany("B-2", "Bolt", True)
         Open()
 
         Assert.Equal({"Amy", "Mia", "Zed"}, Names(dlg.ugContacts.Rows))
-        Assert.StartsWith("Contacts (Records Returned = ", dlg.ugContacts.Text)
-        Assert.Equal("Companies (Records Returned = 0 )", dlg.ugCompanies.Text)
+        Assert.Equal("Contacts (Records Returned = 3 )" & Environment.NewLine & "              (Records Loaded    = 0 )", dlg.ugContacts.Text)
+        Assert.Equal({"Acme", "Bolt"}, dlg.ugCompanies.Rows.Select(Function(r) CStr(r.Cells("Name").Value)).ToArray())
+        Assert.Equal("Companies (Records Returned = 2 )", dlg.ugCompanies.Text)
     End Sub
 
     <Fact>
@@ -85,13 +101,14 @@ Public Class ImportContactsTests
     End Sub
 
     <Fact>
-    Public Sub ReloadCompaniesCaptionsTheTableItBinds()
+    Public Sub ReloadCompaniesShowsTheCallersCompanies()
+        AddCompany("B-1", "Acme", False)
         Open()
-        dlg.ugCompanies.Text = ""
+        AddCompany("B-2", "Bolt", False)
         dlg.button_Reload_Companies.PerformClick()
 
-        Assert.IsType(Of CompanyInfo.CompanyDataDataTable)(dlg.ugCompanies.DataSource)
-        Assert.Equal("Companies (Records Returned = 0 )", dlg.ugCompanies.Text)
+        Assert.Equal(2, dlg.ugCompanies.Rows.Count)
+        Assert.Equal("Companies (Records Returned = 2 )", dlg.ugCompanies.Text)
     End Sub
 
     <Fact>
@@ -131,6 +148,43 @@ Public Class ImportContactsTests
         Open()
 
         Assert.Equal({True, False}, dlg.ugContacts.Rows.Select(Function(r) r.IsFilteredOut).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingACompanyEnablesImportWhileAContactIsTicked()
+        AddContact("Amy")
+        AddCompany("B-1", "Acme", False)
+        Open()
+        Assert.False(dlg.button_Import_Contacts.Enabled)
+
+        Click(dlg.ugCompanies, 0, 5)
+        Assert.Equal("Acme" & vbNewLine & "1 Main St" & vbNewLine & "Springfield, IL 62701" & vbNewLine & "USA", dlg.txtSelectedCompany.Text)
+        Assert.True(dlg.button_Import_Contacts.Enabled)
+
+        dlg.button_Check_Uncheck_Boxes.PerformClick()
+        Assert.False(dlg.button_Import_Contacts.Enabled)
+        Click(dlg.ugContacts, 0, 5)
+        Assert.True(CBool(dlg.ugContacts.Rows(0).Cells("Contacts").Value))
+        Assert.True(dlg.button_Import_Contacts.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ImportAssignsTheTickedContactsToTheCompanyOnce()
+        AddContact("Amy")
+        AddContact("Bob")("Contacts") = False
+        AddContact("Cal")
+        AddCompany("B-7", "Acme", False)
+        Open()
+        Click(dlg.ugCompanies, 0, 5)
+
+        For Each loaded In {2, 2}
+            dlg.button_Import_Contacts.PerformClick()
+            Dim rows = dlg.ugContacts.Rows
+            Assert.Equal({"B-7", "0", "B-7"}, rows.Select(Function(r) r.Cells("WorkKey").Value).ToArray())
+            Assert.Equal({True, False, True}, rows.Select(Function(r) CBool(r.Cells("WasSelected").Value)).ToArray())
+            Assert.Equal({True, False, True}, rows.Select(Function(r) r.IsFilteredOut).ToArray())
+            Assert.EndsWith("(Records Loaded    = " & loaded & " )", dlg.ugContacts.Text)
+        Next
     End Sub
 
     <Fact>
