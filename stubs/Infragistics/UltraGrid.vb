@@ -189,7 +189,9 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.OnPaint(e)
             Dim g = e.Graphics
             SyncLock m_Lock
-                g.DrawString(Text, Font, SystemBrushes.ControlText, 2, 3)
+                Using centered As New StringFormat With {.Alignment = StringAlignment.Center}
+                    g.DrawString(Text, Font, SystemBrushes.ControlText, New RectangleF(0, 3, Width, CaptionHeight), centered)
+                End Using
                 If m_Rows.Band IsNot Nothing Then
                     For Each cell In CellBounds(m_Rows.Band, 0, CaptionHeight)
                         g.FillRectangle(SystemBrushes.Control, cell.Item2)
