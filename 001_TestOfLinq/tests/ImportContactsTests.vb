@@ -101,14 +101,18 @@ Public Class ImportContactsTests
     End Sub
 
     <Fact>
-    Public Sub ReloadCompaniesShowsTheCallersCompanies()
+    Public Sub ReloadCompaniesShowsTheCallersCompaniesAndDropsTheChoice()
+        AddContact("Amy")
         AddCompany("B-1", "Acme", False)
         Open()
+        Click(dlg.ugCompanies, 0, 5)
         AddCompany("B-2", "Bolt", False)
         dlg.button_Reload_Companies.PerformClick()
 
         Assert.Equal(2, dlg.ugCompanies.Rows.Count)
         Assert.Equal("Companies (Records Returned = 2 )", dlg.ugCompanies.Text)
+        Assert.Equal("", dlg.txtSelectedCompany.Text)
+        Assert.False(dlg.button_Import_Contacts.Enabled)
     End Sub
 
     <Fact>
