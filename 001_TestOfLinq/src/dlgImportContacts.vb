@@ -167,10 +167,10 @@ Public Class dlgImportContacts
 
     Private Sub dlgImportContacts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Contact setup is started on a thread-pool thread through BeginInvoke, so Load goes
+        ' Contact setup is posted to the form's own thread through BeginInvoke, so Load goes
         ' straight on to the companies without waiting for it.
         Dim ContactsLoad As New GetAllContacts(AddressOf control_UI_Loading)
-        ContactsLoad.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(ContactsLoad)
 
         load_Companies_Control()
 
@@ -252,7 +252,7 @@ Public Class dlgImportContacts
 
         Me.ugContacts.DataSource = udsContacts
 
-        'Once the initial population of the data have finished the worker needs to beging painting the 
+        'Once the initial population of the data have finished the grid needs to beging painting the 
         'screen allowing the user to interact with findings.
         Dim band As UltraGridBand
         ' "Band 0" is the key the designer gives the root band.
@@ -284,9 +284,9 @@ Public Class dlgImportContacts
 
 
     Private Sub load_Companies_Control()
-        'Create a thread to load the control
+        'Post the load of the control to the form's own thread
         Dim CompaniesLoad As New GetAllCompanies(AddressOf load_Companies)
-        CompaniesLoad.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(CompaniesLoad)
     End Sub
 
     Private Sub load_Companies()

@@ -39,7 +39,7 @@ Public Class ImportContactsTests
         GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
-    ''' <summary>Shows the dialog and waits for the two loads that Load starts in the background.</summary>
+    ''' <summary>Shows the dialog and waits for the two loads that Load posts to the dialog's thread.</summary>
     Private Sub Open()
         dlg.Show()
         WaitFor(Function() dlg.ugContacts.Text.StartsWith("Contacts (") AndAlso dlg.ugCompanies.Text.StartsWith("Companies ("))
@@ -65,8 +65,13 @@ Public Class ImportContactsTests
         AddContact("Mia")
         AddCompany("B-1", "Acme", False)
         AddCompany("B-2", "Bolt", True)
+        Dim bindingThreads As New List(Of Integer)
+        AddHandler dlg.ugContacts.InitializeLayout, Sub() bindingThreads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        AddHandler dlg.ugCompanies.InitializeLayout, Sub() bindingThreads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
         Open()
 
+        ' Both grids are bound on the window's own thread.
+        Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId, Threading.Thread.CurrentThread.ManagedThreadId}, bindingThreads.ToArray())
         Assert.Equal({"Amy", "Mia", "Zed"}, Names(dlg.ugContacts.Rows))
         Assert.Equal("Contacts (Records Returned = 3 )" & Environment.NewLine & "              (Records Loaded    = 0 )", dlg.ugContacts.Text)
         Assert.Equal({"Acme", "Bolt"}, dlg.ugCompanies.Rows.Select(Function(r) CStr(r.Cells("Name").Value)).ToArray())
