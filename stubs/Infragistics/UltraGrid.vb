@@ -14,7 +14,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Implements ISupportInitialize
 
         Private Const Indent As Integer = 16
-        Private ReadOnly m_Lock As New Object
         Private m_DataSource As Object
         Private m_Initializing As Boolean
         Private m_Rows As New RowsCollection(Nothing)
@@ -63,36 +62,34 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Rebuilds the rows from the data, drops the selection and raises InitializeLayout.</summary>
         Private Sub Bind()
             Dim hadSelection As Boolean
-            SyncLock m_Lock
-                Dim source = m_DataSource
-                Dim member = ""
-                Dim binding = TryCast(source, BindingSource)
-                If binding IsNot Nothing Then
-                    source = binding.DataSource
-                    member = binding.DataMember
-                End If
-                Dim dataSet = TryCast(source, DataSet)
-                If dataSet IsNot Nothing Then
-                    source = If(member <> "", dataSet.Tables(member), dataSet.Tables.Cast(Of DataTable).FirstOrDefault())
-                End If
-                Dim table = TryCast(source, DataTable)
-                Dim data = TryCast(source, UltraDataSource)
-                If table IsNot Nothing Then
-                    Dim band = BandFor(table.TableName, table.Columns.Cast(Of DataColumn).Select(Function(c) Tuple.Create(c.ColumnName, c.DataType)))
-                    m_Rows = New RowsCollection(band)
-                    For Each row As DataRow In table.Rows
-                        If row.RowState <> DataRowState.Deleted Then m_Rows.Add(New UltraGridRow(band, Nothing, row))
-                    Next
-                ElseIf data IsNot Nothing Then
-                    m_Rows = DataRows(data.Band, data.Rows, Nothing)
-                Else
-                    m_Rows = New RowsCollection(Nothing)
-                End If
-                hadSelection = Selected.Rows.Count > 0
-                Selected.Rows.Clear()
-                RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(DisplayLayout))
-            End SyncLock
-            Repaint()
+            Dim source = m_DataSource
+            Dim member = ""
+            Dim binding = TryCast(source, BindingSource)
+            If binding IsNot Nothing Then
+                source = binding.DataSource
+                member = binding.DataMember
+            End If
+            Dim dataSet = TryCast(source, DataSet)
+            If dataSet IsNot Nothing Then
+                source = If(member <> "", dataSet.Tables(member), dataSet.Tables.Cast(Of DataTable).FirstOrDefault())
+            End If
+            Dim table = TryCast(source, DataTable)
+            Dim data = TryCast(source, UltraDataSource)
+            If table IsNot Nothing Then
+                Dim band = BandFor(table.TableName, table.Columns.Cast(Of DataColumn).Select(Function(c) Tuple.Create(c.ColumnName, c.DataType)))
+                m_Rows = New RowsCollection(band)
+                For Each row As DataRow In table.Rows
+                    If row.RowState <> DataRowState.Deleted Then m_Rows.Add(New UltraGridRow(band, Nothing, row))
+                Next
+            ElseIf data IsNot Nothing Then
+                m_Rows = DataRows(data.Band, data.Rows, Nothing)
+            Else
+                m_Rows = New RowsCollection(Nothing)
+            End If
+            hadSelection = Selected.Rows.Count > 0
+            Selected.Rows.Clear()
+            RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(DisplayLayout))
+            Invalidate()
             If hadSelection Then RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
         End Sub
 
@@ -137,18 +134,9 @@ Namespace Infragistics.Win.UltraWinGrid
             Next
         End Sub
 
-        ''' <summary>Repaints on the window's own thread.</summary>
-        Friend Sub Repaint()
-            If Not InvokeRequired Then
-                Invalidate()
-            ElseIf IsHandleCreated Then
-                BeginInvoke(New MethodInvoker(AddressOf Invalidate))
-            End If
-        End Sub
-
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
-            Repaint()
+            Invalidate()
         End Sub
 
         Private ReadOnly Property LineHeight As Integer
@@ -188,38 +176,36 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim g = e.Graphics
-            SyncLock m_Lock
-                Using centered As New StringFormat With {.Alignment = StringAlignment.Center}
-                    g.DrawString(Text, Font, SystemBrushes.ControlText, New RectangleF(0, 3, Width, CaptionHeight), centered)
-                End Using
-                If m_Rows.Band IsNot Nothing Then
-                    For Each cell In CellBounds(m_Rows.Band, 0, CaptionHeight)
-                        g.FillRectangle(SystemBrushes.Control, cell.Item2)
-                        ControlPaint.DrawBorder3D(g, cell.Item2)
-                        g.DrawString(cell.Item1.Header.Caption, Font, SystemBrushes.ControlText, cell.Item2.X + 2, cell.Item2.Y + 3)
-                    Next
-                End If
-                If RowsTop > CaptionHeight + LineHeight Then
-                    g.FillRectangle(Brushes.Khaki, 0, CaptionHeight + LineHeight, Width, LineHeight)
-                End If
-                Dim y = RowsTop
-                For Each row In AllRows(True)
-                    Dim x = Depth(row) * Indent
-                    Dim isSelected = Selected.Rows.Contains(row)
-                    If isSelected Then g.FillRectangle(SystemBrushes.Highlight, x, y, Width - x, LineHeight)
-                    Dim brush = If(isSelected, SystemBrushes.HighlightText, If(row.IsFilteredOut, Brushes.Gray, SystemBrushes.WindowText))
-                    For Each cell In CellBounds(row.Band, x, y)
-                        Dim value = row.Cells(cell.Item1.Key).Value
-                        Dim bounds = cell.Item2
-                        If cell.Item1.DataType Is GetType(Boolean) Then
-                            ControlPaint.DrawCheckBox(g, bounds.X + 2, bounds.Y + 3, bounds.Height - 6, bounds.Height - 6, If(True.Equals(value), ButtonState.Checked, ButtonState.Normal))
-                        Else
-                            g.DrawString(Convert.ToString(value), Font, brush, New RectangleF(bounds.X + 2, bounds.Y + 3, bounds.Width - 4, bounds.Height - 3))
-                        End If
-                    Next
-                    y += LineHeight
+            Using centered As New StringFormat With {.Alignment = StringAlignment.Center}
+                g.DrawString(Text, Font, SystemBrushes.ControlText, New RectangleF(0, 3, Width, CaptionHeight), centered)
+            End Using
+            If m_Rows.Band IsNot Nothing Then
+                For Each cell In CellBounds(m_Rows.Band, 0, CaptionHeight)
+                    g.FillRectangle(SystemBrushes.Control, cell.Item2)
+                    ControlPaint.DrawBorder3D(g, cell.Item2)
+                    g.DrawString(cell.Item1.Header.Caption, Font, SystemBrushes.ControlText, cell.Item2.X + 2, cell.Item2.Y + 3)
                 Next
-            End SyncLock
+            End If
+            If RowsTop > CaptionHeight + LineHeight Then
+                g.FillRectangle(Brushes.Khaki, 0, CaptionHeight + LineHeight, Width, LineHeight)
+            End If
+            Dim y = RowsTop
+            For Each row In AllRows(True)
+                Dim x = Depth(row) * Indent
+                Dim isSelected = Selected.Rows.Contains(row)
+                If isSelected Then g.FillRectangle(SystemBrushes.Highlight, x, y, Width - x, LineHeight)
+                Dim brush = If(isSelected, SystemBrushes.HighlightText, If(row.IsFilteredOut, Brushes.Gray, SystemBrushes.WindowText))
+                For Each cell In CellBounds(row.Band, x, y)
+                    Dim value = row.Cells(cell.Item1.Key).Value
+                    Dim bounds = cell.Item2
+                    If cell.Item1.DataType Is GetType(Boolean) Then
+                        ControlPaint.DrawCheckBox(g, bounds.X + 2, bounds.Y + 3, bounds.Height - 6, bounds.Height - 6, If(True.Equals(value), ButtonState.Checked, ButtonState.Normal))
+                    Else
+                        g.DrawString(Convert.ToString(value), Font, brush, New RectangleF(bounds.X + 2, bounds.Y + 3, bounds.Width - 4, bounds.Height - 3))
+                    End If
+                Next
+                y += LineHeight
+            Next
         End Sub
 
         ''' <summary>A click on a Boolean cell whose column edits on click toggles it; elsewhere on a row it selects the row.</summary>
@@ -227,23 +213,21 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.OnMouseDown(e)
             Dim row As UltraGridRow
             Dim column As UltraGridColumn = Nothing
-            SyncLock m_Lock
-                Dim shown = AllRows(True)
-                If e.Y < RowsTop OrElse (e.Y - RowsTop) \ LineHeight >= shown.Count Then Return
-                row = shown((e.Y - RowsTop) \ LineHeight)
-                For Each cell In CellBounds(row.Band, Depth(row) * Indent, 0)
-                    If e.X >= cell.Item2.Left AndAlso e.X < cell.Item2.Right Then column = cell.Item1
-                Next
-            End SyncLock
+            Dim shown = AllRows(True)
+            If e.Y < RowsTop OrElse (e.Y - RowsTop) \ LineHeight >= shown.Count Then Return
+            row = shown((e.Y - RowsTop) \ LineHeight)
+            For Each cell In CellBounds(row.Band, Depth(row) * Indent, 0)
+                If e.X >= cell.Item2.Left AndAlso e.X < cell.Item2.Right Then column = cell.Item1
+            Next
             If column IsNot Nothing AndAlso column.DataType Is GetType(Boolean) AndAlso column.CellClickAction = CellClickAction.Edit Then
                 Dim cell = row.Cells(column.Key)
                 cell.Value = Not True.Equals(cell.Value)
-                Repaint()
+                Invalidate()
                 RaiseEvent CellChange(Me, New CellEventArgs(cell))
             Else
                 If DisplayLayout.Override.SelectTypeRow = SelectType.Single OrElse ModifierKeys <> Keys.Control Then Selected.Rows.Clear()
                 If Not Selected.Rows.Contains(row) Then Selected.Rows.Add(row)
-                Repaint()
+                Invalidate()
                 RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
             End If
         End Sub

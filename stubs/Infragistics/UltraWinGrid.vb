@@ -210,7 +210,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
 
         Private Sub m_Override_Changed() Handles m_Override.Changed
-            Grid.Repaint()
+            Grid.Invalidate()
         End Sub
     End Class
 
@@ -400,7 +400,7 @@ Namespace Infragistics.Win.UltraWinGrid
             For Each row In If(rows, grid.AllRows().Where(Function(r) r.Band Is Band))
                 row.Cells(Key).Value = check
             Next
-            grid.Repaint()
+            grid.Invalidate()
         End Sub
     End Class
 
