@@ -292,10 +292,10 @@ Public Class dlgImportContacts
     Private Sub load_Companies()
 
         ' Each call binds a new table, so earlier rows and the company selection are dropped.
-        Dim loadedContactsData As New CompanyInfo.CompanyDataDataTable
-        loadedContactsData.Merge(Me.CompanyInfo.CompanyData)
+        Dim loadedCompaniesData As New CompanyInfo.CompanyDataDataTable
+        loadedCompaniesData.Merge(Me.CompanyInfo.CompanyData)
 
-        Me.ugCompanies.DataSource = loadedContactsData
+        Me.ugCompanies.DataSource = loadedCompaniesData
 
 
         ' Counted right after binding, so the caption reflects the table just bound; an empty
